@@ -29,7 +29,7 @@ Public Class AnnunciatorG
                 ' Tag is a string such as "12". Late binding converts it to the array index.
                 If mAlarmFresh(C.Tag) Then
                     'А мигтактвай всички Аларми със съответните Цветове
-                    If i < 12 Then 'Trip Alarm
+                    If C.Tag < 12 Then 'Trip Alarm
                         C.BackColor = Drawing.Color.Red
                     Else           'NonTrip Alarm
                         C.BackColor = Drawing.Color.Gold

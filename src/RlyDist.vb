@@ -189,13 +189,12 @@ Public Class RlyDist
     End Function
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' Runs before the flags are cleared below.
-        State = False 'remove acitve back
-        Me.BackColor = Color.LightGray
         Dim i As Integer
         For i = 0 To 31
             mLed(i) = False
         Next
+        State = False 'remove acitve back
+        Me.BackColor = Color.LightGray
     End Sub
     Property CurrentR() As String
         Get
