@@ -9,6 +9,17 @@ Public Class MfmTests
         Return ScreenColor(m, New Point(22 + column, 29 + 117 - height))
     End Function
 
+    Private Shared Sub ShowTrend(ByVal m As Mfm)
+        m.MfmState = 2
+        m.CTR = 400
+        Pump(100)
+    End Sub
+
+    Private Shared Sub Sample(ByVal m As Mfm, ByVal r As Double, Optional ByVal y As Double = 0, Optional ByVal b As Double = 0)
+        m.RefreshData(r, y, b, 0, 0, 0)
+        Pump(100)
+    End Sub
+
     <Fact>
     Public Sub ShowsAmpsThenPowerReadings()
         Dim m As New Mfm
@@ -46,11 +57,8 @@ Public Class MfmTests
     Public Sub TrendDrawsThePhasesScaledByCtr()
         Dim m As New Mfm
         Using Place(m)
-            m.MfmState = 2
-            m.CTR = 400
-            Pump(100)
-            m.RefreshData(250, 400, 100, 0, 0, 0)
-            Pump(100)
+            ShowTrend(m)
+            Sample(m, 250, 400, 100)
             Assert.Equal(Color.Red.ToArgb(), Trace(m, 299, 50).ToArgb())
             Assert.Equal(Color.Orange.ToArgb(), Trace(m, 299, 80).ToArgb())
             Assert.Equal(Color.Blue.ToArgb(), Trace(m, 299, 20).ToArgb())
@@ -67,14 +75,10 @@ Public Class MfmTests
             For i As Integer = 1 To 298
                 m.RefreshData(200, 0, 0, 0, 0, 0)
             Next
-            m.MfmState = 2
-            m.CTR = 400
-            Pump(100)
-            m.RefreshData(200, 0, 0, 0, 0, 0)
-            Pump(100)
+            ShowTrend(m)
+            Sample(m, 200)
             Assert.Equal(Color.Red.ToArgb(), Trace(m, 0, 60).ToArgb())
-            m.RefreshData(200, 0, 0, 0, 0, 0)
-            Pump(100)
+            Sample(m, 200)
             Assert.Equal(Color.AliceBlue.ToArgb(), Trace(m, 0, 60).ToArgb())
             Assert.Equal(Color.Red.ToArgb(), Trace(m, 0, 40).ToArgb())
         End Using

@@ -47,28 +47,21 @@ Public Class SwitchTests
         Next
     End Sub
 
-    <Fact>
-    Public Sub DescrSwitchClickTogglesAndCtrlClickCommands()
-        Dim s As New DescrSwitch, commanded As Object = Nothing
-        AddHandler s.CntrlCmd, Sub(sender, e) commanded = sender
-        ClicksToggleAndCommand(s, Function() commanded)
-    End Sub
-
-    <Fact>
-    Public Sub DescrSwitchHClickTogglesAndCtrlClickCommands()
-        Dim s As New DescrSwitchH, commanded As Object = Nothing
-        AddHandler s.CntrlCmd, Sub(sender, e) commanded = sender
-        ClicksToggleAndCommand(s, Function() commanded)
-    End Sub
-
-    Private Shared Sub ClicksToggleAndCommand(ByVal s As Object, ByVal commanded As Func(Of Object))
+    <Theory>
+    <InlineData(GetType(DescrSwitch))>
+    <InlineData(GetType(DescrSwitchH))>
+    Public Sub ClickTogglesAndCtrlClickCommands(ByVal kind As Type)
+        Dim s As Object = Activator.CreateInstance(kind), commanded As Object = Nothing
+        Dim record As Action(Of Object, EventArgs) = Sub(sender, e) commanded = sender
+        Dim cntrlCmd As Reflection.EventInfo = kind.GetEvent("CntrlCmd")
+        cntrlCmd.AddEventHandler(s, [Delegate].CreateDelegate(cntrlCmd.EventHandlerType, record.Target, record.Method))
         Using Place(s)
             Dim base As OvalShape = Shape(s, "OvalShapeBase")
             ClickOn(s, base)
             Assert.False(s.Position)
-            Assert.Null(commanded())
+            Assert.Null(commanded)
             ClickOn(s, base, withCtrl:=True)
-            Assert.Same(base, commanded())
+            Assert.Same(base, commanded)
             Assert.False(s.Position)
         End Using
     End Sub
