@@ -7,7 +7,6 @@ Module Host
         Dim f As New Form With {.StartPosition = FormStartPosition.Manual, .Location = Point.Empty, .ClientSize = New Size(640, 560)}
         f.Controls.AddRange(controls)
         f.Show()
-        f.Activate()
         Pump(100)
         Return f
     End Function
