@@ -70,6 +70,9 @@ Public Class Mfm
             ' 2 it is 330-20-3 = 307 by 150-27-5 = 118.
             mydim = New Bitmap(Me.Width - LeftMargin - RightMargin, Me.Height - TopMargin - BottomMargin)
 
+            ' The full-scale label is rounded to tens from the plot height the trend is drawn at.
+            ' At height 150 with CTR 400 it gives (150-27-5-4)*5 = 570 A.
+            MaxA = (Math.Round(((Me.Height - TopMargin - BottomMargin - 4) * ZoomIn / 10))) * 10
             MyDraw.FillRectangle(Brushes.AliceBlue, LeftMargin + 2, TopMargin + 2, Me.Width - LeftMargin - RightMargin - 4, Me.Height - TopMargin - BottomMargin - 4)
             MyDraw.DrawString(Trim(Str(MaxA)) & "Amp", MyFont, Brushes.Black, LeftMargin + 2, TopMargin + 2)
             MyDraw.DrawLine(Pens.Black, LeftMargin, (Me.Width - TopMargin - BottomMargin) \ 2, Me.Width - RightMargin, (Me.Width - TopMargin - BottomMargin) \ 2)
@@ -187,10 +190,6 @@ Public Class Mfm
             mCtr = value
             ' ZoomIn is amps per pixel, so a CTR of 400 gives 5 A per pixel.
             ZoomIn = value / 80
-            ' The full-scale label is rounded to tens from the plot height at the moment CTR is
-            ' set, and it is not recomputed when MfmState resizes the control. At height 150 with
-            ' CTR 400 it gives (150-27-5-4)*5 = 570 A.
-            MaxA = (Math.Round(((Me.Height - TopMargin - BottomMargin - 4) * ZoomIn / 10))) * 10
         End Set
     End Property
 

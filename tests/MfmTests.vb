@@ -10,8 +10,9 @@ Public Class MfmTests
     End Function
 
     Private Shared Sub ShowTrend(ByVal m As Mfm)
-        m.MfmState = 2
+        ' CTR first, as a station program sets it once at start-up.
         m.CTR = 400
+        m.MfmState = 2
         Pump(100)
     End Sub
 
