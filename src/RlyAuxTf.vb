@@ -14,7 +14,7 @@ Public Class RlyAuxTf
     '
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Sz = False Then
-            Sz = True
+            Panel1_Click(sender, e)
             Exit Sub
         End If
         Sz = False
@@ -76,6 +76,9 @@ Public Class RlyAuxTf
                             DirectCast(ob, OvalShape).FillColor = Color.Gold
                             DirectCast(ob, OvalShape).FillStyle = FillStyle.Solid
                         End If
+                    Else
+                        DirectCast(ob, OvalShape).FillColor = Color.LightGray
+                        DirectCast(ob, OvalShape).FillStyle = FillStyle.Solid
                     End If
                 End If
             Next ob

@@ -23,7 +23,7 @@ Public Class RlyDist
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Toggles the view size. Collapsing shows Panel1 again, because Panel1_Click hid it.
         If Sz = False Then
-            Sz = True
+            Panel1_Click(sender, e)
         Else
             Sz = False
             Panel1.Visible = True
@@ -97,6 +97,9 @@ Public Class RlyDist
                                 CType(c, OvalShape).FillStyle = FillStyle.Solid
 
                             End If
+                        Else
+                            CType(c, OvalShape).FillColor = Color.LightGray
+                            CType(c, OvalShape).FillStyle = FillStyle.Solid
                         End If
                     End If
                 Next

@@ -52,8 +52,11 @@ Public Class RelayTests
             Assert.Equal(0, f.Controls.GetChildIndex(r))
             Press(r, "Button1")
             Assert.Equal(New Size(52, 52), r.Size)
+            neighbour.BringToFront()
             Press(r, "Button1")
             Assert.Equal(New Size(450, height), r.Size)
+            Assert.False(Part(r, "Panel1").Visible)
+            Assert.Equal(0, f.Controls.GetChildIndex(r))
         End Using
     End Sub
 
@@ -61,11 +64,14 @@ Public Class RelayTests
     Public Sub ResetClearsEveryLampInEitherView(ByVal kind As Type, ByVal trip As Integer, ByVal alarm As Integer, ByVal height As Integer)
         Dim r As Object = Activator.CreateInstance(kind)
         Using Place(r)
+            r.Sz = True
             r.SetLed(trip)
+            r.Sz = False
             Press(r, "Button2")
             Assert.False(r.GetLed(trip))
             Assert.Equal(Color.LightGray, Part(r, "Panel1").BackColor)
             r.Sz = True
+            Assert.Equal(Color.LightGray, Lamp(r, trip).FillColor)
             r.SetLed(trip)
             r.SetLed(alarm)
             Press(r, "Button2")
