@@ -125,10 +125,11 @@ Public Class Semaphore
                 End If
                 Tick += 1
             Else
-                ' InputOn is restored first because the InputOff setter reads InputOn to choose
+                ' The bars are redrawn from the inputs as they are now, so one set during the test
+                ' is kept. InputOn goes first because the InputOff setter reads InputOn to choose
                 ' the final bars.
-                InputOn = tmpOn
-                InputOff = tmpOff
+                InputOn = mInputOn
+                InputOff = mInputOff
                 TestStart = False
                 Tick = 0
             End If

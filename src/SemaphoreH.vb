@@ -157,8 +157,8 @@ Public Class SemaphoreH
                 Tick = Tick + 1
             Else
                 'Восстанавливаем состояния
-                Me.InputOn = tmpOn
-                Me.InputOff = tmpOff
+                Me.InputOn = mInputOn
+                Me.InputOff = mInputOff
                 'Сбрасываем флаги для корректной работы 
                 TestStart = False
                 Tick = 0

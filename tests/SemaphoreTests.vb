@@ -35,6 +35,21 @@ Public Class SemaphoreTests
         End Using
     End Sub
 
+    <Theory>
+    <InlineData(GetType(Semaphore))>
+    <InlineData(GetType(SemaphoreH))>
+    Public Sub InputSetDuringTheLampTestIsKept(ByVal kind As Type)
+        Dim s As Object = Activator.CreateInstance(kind)
+        Using Place(s)
+            ClickOn(s, Shape(s, "OvalShapeBase"))
+            Assert.True(PumpUntil(Function() Shape(s, "LnV").Visible, 1000))
+            s.InputOn = True
+            Pump(700)
+            Assert.True(s.InputOn)
+            Assert.False(Shape(s, "LnO").Visible)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub LampTestRestoresBothInputs()
         Dim s As New Semaphore With {.InputOn = True, .InputOff = True}
