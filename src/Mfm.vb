@@ -75,7 +75,7 @@ Public Class Mfm
             MaxA = (Math.Round(((Me.Height - TopMargin - BottomMargin - 4) * ZoomIn / 10))) * 10
             MyDraw.FillRectangle(Brushes.AliceBlue, LeftMargin + 2, TopMargin + 2, Me.Width - LeftMargin - RightMargin - 4, Me.Height - TopMargin - BottomMargin - 4)
             MyDraw.DrawString(Trim(Str(MaxA)) & "Amp", MyFont, Brushes.Black, LeftMargin + 2, TopMargin + 2)
-            MyDraw.DrawLine(Pens.Black, LeftMargin, (Me.Width - TopMargin - BottomMargin) \ 2, Me.Width - RightMargin, (Me.Width - TopMargin - BottomMargin) \ 2)
+            MyDraw.DrawLine(Pens.Black, LeftMargin, TopMargin + (Me.Height - TopMargin - BottomMargin) \ 2, Me.Width - RightMargin, TopMargin + (Me.Height - TopMargin - BottomMargin) \ 2)
             For Count = 0 To 299
                 If AmpR(Count) > 0 Then
                     ' Values plot upward from the bitmap bottom. Samples of zero or less are not
@@ -103,6 +103,8 @@ Public Class Mfm
 
             Next
             MyDraw.DrawImage(mydim, LeftMargin + 2, TopMargin + 2)
+            mydim.Dispose()
+            MyDraw.Dispose()
 
         End If
     End Sub

@@ -78,9 +78,9 @@ Public Class MfmTests
             Next
             ShowTrend(m)
             Sample(m, 200)
-            Assert.Equal(Color.Red.ToArgb(), Trace(m, 0, 60).ToArgb())
+            Assert.Equal(Color.Red.ToArgb(), Trace(m, 0, 59).ToArgb())
             Sample(m, 200)
-            Assert.Equal(Color.AliceBlue.ToArgb(), Trace(m, 0, 60).ToArgb())
+            Assert.Equal(Color.AliceBlue.ToArgb(), Trace(m, 0, 59).ToArgb())
             Assert.Equal(Color.Red.ToArgb(), Trace(m, 0, 40).ToArgb())
         End Using
     End Sub
