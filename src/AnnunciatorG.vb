@@ -22,6 +22,9 @@ Public Class AnnunciatorG
         AlarmI = i 'Obtain Alarm No
         mAlarmFresh(i) = True 'New Alarm Received
         AlarmAccepted = False
+        ' Set before any message is pumped below, so an Accept that runs there is not undone.
+        Timer1.Enabled = True          'Мигтактвай и Пусни Звука
+        AnnReseted = False
 
         'Now For Both Annw ins in Case Multiple Alarms Wave
         For Each C As Control In Me.Controls
@@ -48,12 +51,9 @@ Public Class AnnunciatorG
             Panel1.BackColor = Drawing.Color.Gold
         End If
 
-        ' Pumps pending messages so the new colours paint before blinking starts. Queued ticks or
+        ' Pumps pending messages so the new colours paint before the first blink. Queued ticks or
         ' clicks can run here too.
         Application.DoEvents()
-        Timer1.Enabled = True          'Мигтактвай и Пусни Звука
-        AnnReseted = False
-        AlarmAccepted = False
     End Sub
 
     Private Sub AlarmNonTrip(ByVal WndNo As Integer)
