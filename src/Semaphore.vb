@@ -96,7 +96,7 @@ Public Class Semaphore
 
         If TestStart = True Then
             ' The first tick after a click saves the inputs and draws the test picture, and the
-            ' next tick, 500 ms later, restores them.
+            ' next tick, 500 ms later, redraws the inputs.
             If Tick = 0 Then
                 tmpOff = InputOff
                 tmpOn = InputOn
