@@ -1,4 +1,12 @@
 Public Class SemaphoreTests
+    ' Places a disc with neither input set, clicks it and waits for the test picture: the vertical bar.
+    Private Shared Function StartLampTest(ByVal s As Object) As Form
+        Dim f As Form = Place(s)
+        ClickOn(s, Shape(s, "OvalShapeBase"))
+        Assert.True(PumpUntil(Function() Shape(s, "LnV").Visible, 1000))
+        Return f
+    End Function
+
     ' The inputs and the bars they show; neither input shows the slash alone.
     <Theory>
     <InlineData(GetType(Semaphore), True, False, True, False)>
@@ -25,9 +33,7 @@ Public Class SemaphoreTests
     <InlineData(GetType(SemaphoreH))>
     Public Sub DiscClickShowsTheTestPictureForOneTick(ByVal kind As Type)
         Dim s As Object = Activator.CreateInstance(kind)
-        Using Place(s)
-            ClickOn(s, Shape(s, "OvalShapeBase"))
-            Assert.True(PumpUntil(Function() Shape(s, "LnV").Visible, 1000))
+        Using StartLampTest(s)
             Assert.False(Shape(s, "LnO").Visible)
             Pump(700)
             Assert.True(Shape(s, "LnO").Visible)
@@ -40,9 +46,7 @@ Public Class SemaphoreTests
     <InlineData(GetType(SemaphoreH))>
     Public Sub InputSetDuringTheLampTestIsKept(ByVal kind As Type)
         Dim s As Object = Activator.CreateInstance(kind)
-        Using Place(s)
-            ClickOn(s, Shape(s, "OvalShapeBase"))
-            Assert.True(PumpUntil(Function() Shape(s, "LnV").Visible, 1000))
+        Using StartLampTest(s)
             s.InputOn = True
             Pump(700)
             Assert.True(s.InputOn)
