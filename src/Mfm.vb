@@ -22,7 +22,7 @@ Public Class Mfm
 
     Public Sub RefreshData(ByVal r As Double, ByVal y As Double, ByVal b As Double, ByVal va As Double, ByVal m As Double, ByVal vr As Double)
         Dim MyDraw As Graphics
-        Dim mydim As Bitmap
+        Dim TrendBitmap As Bitmap
         Dim ZoomR As Double
         Dim ZoomY As Double
         Dim ZoomB As Double
@@ -62,13 +62,12 @@ Public Class Mfm
             ' The graph goes straight to the screen and is only redrawn by the next RefreshData
             ' call.
             MyDraw = Me.CreateGraphics
-            Dim AxisPosY As Integer = 15
             MyDraw.DrawLine(Pens.Black, LeftMargin, TopMargin, LeftMargin, Me.Height)
             MyDraw.DrawLine(Pens.Black, Me.Width - RightMargin, TopMargin, Me.Width - RightMargin, Me.Height)
             MyDraw.DrawLine(Pens.Magenta, 0, Me.Height - BottomMargin, Me.Width, Me.Height - BottomMargin)
             ' Column x of the bitmap is sample x, so it must be at least 300 pixels wide. In state
             ' 2 it is 330-20-3 = 307 by 150-27-5 = 118.
-            mydim = New Bitmap(Me.Width - LeftMargin - RightMargin, Me.Height - TopMargin - BottomMargin)
+            TrendBitmap = New Bitmap(Me.Width - LeftMargin - RightMargin, Me.Height - TopMargin - BottomMargin)
 
             ' The full-scale label is rounded to tens from the plot height the trend is drawn at.
             ' At height 150 with CTR 400 it gives (150-27-5-4)*5 = 570 A.
@@ -82,28 +81,28 @@ Public Class Mfm
                     ' drawn.
                     ZoomR = AmpR(Count) / ZoomIn
                     ' Three rows per sample give a trace three pixels thick.
-                    PlotPixel(mydim, Count, mydim.Height - ZoomR - 1, Color.Red)
-                    PlotPixel(mydim, Count, mydim.Height - ZoomR, Color.Red)
-                    PlotPixel(mydim, Count, mydim.Height - ZoomR + 1, Color.Red)
+                    PlotPixel(TrendBitmap, Count, TrendBitmap.Height - ZoomR - 1, Color.Red)
+                    PlotPixel(TrendBitmap, Count, TrendBitmap.Height - ZoomR, Color.Red)
+                    PlotPixel(TrendBitmap, Count, TrendBitmap.Height - ZoomR + 1, Color.Red)
                 End If
 
                 If AmpY(Count) > 0 Then
                     ZoomY = AmpY(Count) / ZoomIn
-                    PlotPixel(mydim, Count, mydim.Height - ZoomY - 1, Color.Orange)
-                    PlotPixel(mydim, Count, mydim.Height - ZoomY, Color.Orange)
-                    PlotPixel(mydim, Count, mydim.Height - ZoomY + 1, Color.Orange)
+                    PlotPixel(TrendBitmap, Count, TrendBitmap.Height - ZoomY - 1, Color.Orange)
+                    PlotPixel(TrendBitmap, Count, TrendBitmap.Height - ZoomY, Color.Orange)
+                    PlotPixel(TrendBitmap, Count, TrendBitmap.Height - ZoomY + 1, Color.Orange)
                 End If
 
                 If AmpB(Count) > 0 Then
                     ZoomB = AmpB(Count) / ZoomIn
-                    PlotPixel(mydim, Count, mydim.Height - ZoomB - 1, Color.Blue)
-                    PlotPixel(mydim, Count, mydim.Height - ZoomB, Color.Blue)
-                    PlotPixel(mydim, Count, mydim.Height - ZoomB + 1, Color.Blue)
+                    PlotPixel(TrendBitmap, Count, TrendBitmap.Height - ZoomB - 1, Color.Blue)
+                    PlotPixel(TrendBitmap, Count, TrendBitmap.Height - ZoomB, Color.Blue)
+                    PlotPixel(TrendBitmap, Count, TrendBitmap.Height - ZoomB + 1, Color.Blue)
                 End If
 
             Next
-            MyDraw.DrawImage(mydim, LeftMargin + 2, TopMargin + 2)
-            mydim.Dispose()
+            MyDraw.DrawImage(TrendBitmap, LeftMargin + 2, TopMargin + 2)
+            TrendBitmap.Dispose()
             MyDraw.Dispose()
 
         End If
