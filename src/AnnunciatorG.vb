@@ -122,7 +122,7 @@ Public Class AnnunciatorG
        AnnWin5.Click, AnnWin6.Click, AnnWin7.Click, AnnWin8.Click, _
        AnnWin9.Click, AnnWin10.Click, _
        AnnWin11.Click, AnnWin12.Click, AnnWin13.Click, AnnWin14.Click, _
-       AnnWin15.Click, AnnWin15.Click, AnnWin16.Click, AnnWin17.Click, _
+       AnnWin15.Click, AnnWin16.Click, AnnWin17.Click, _
        AnnWin18.Click, AnnWin19.Click, AnnWin20.Click
     End Sub
 
